@@ -11,8 +11,6 @@ Partial Module MainProgram
         Counters_remove(index) += count_remove
     End Sub
 
-    Public Const SP2 As String = Chr(34) & "SP2" & Chr(34)
-
     ''' <summary>
     ''' Compares Major, Minor, Build and Revision in that order and returns 1, -1 or 0. For example,
     ''' 11.0.9600.17 against 11.0.9600.16 gives 1.

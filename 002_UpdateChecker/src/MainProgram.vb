@@ -5,8 +5,6 @@ Partial Friend Module MainProgram 'BRITENIX_Prog_730 ESU for all E-OS
     Public Const Melnetia_Update_List_version_DATE As Double = 3.829646878740571E+16
     Public Const BritenixDownloadUrl As String = "http://tool-site.example/download"
     Public Const BritenixSearchUrl As String = "http://tool-site.example/searchapi1.php?pattern="
-    Public Const BritenixVersionFile As String = "http://tool-site.example/version/BRITENIX_W7.txt"
-    Public Const britenix_special As String = "http://tool-site.example/"
     Public Const Update_HistoryUrl As String = "https://support.microsoft.com/help/22801"
     Public Const no_download_link As String = "no download link"
     Public AnzDirectLinks As Integer

@@ -1,9 +1,5 @@
 Partial Module MainProgram
     ''' <summary>
-    ''' The value includes the surrounding double quotes, so it is five characters long, not three.
-    ''' </summary>
-    Public Const SP2 As String = Chr(34) & "SP2" & Chr(34)
-    ''' <summary>
     ''' Rollup_Updates must already be allocated by the caller, since index 0 is written directly.
     ''' The entries need not be in numeric order because the sort at the end orders them.
     ''' </summary>
