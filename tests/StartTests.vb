@@ -52,13 +52,13 @@ Public Class StartTests
                                              End Sub)
         Assert.Equal({"ProgramStart", "Get_Check_Options1"}, Shown)
         Assert.Equal("W7x64", Foundation)
-        Assert.Equal("5", Packages)
+        Assert.Equal("7", Packages)
         Assert.Equal("1", Bad)
         Assert.Equal(MainProgram.W7x64, MainProgram.FoundationTypeInp)
         Assert.True(MainProgram.Foundation_is_Client And MainProgram.Foundation_is_x64 And Not MainProgram.Foundation_is_Server)
         Assert.Equal(2479943, MainProgram.PackInput(3).KB)
-        Assert.Equal(2491683, MainProgram.PackInput(4).KB)
-        Assert.Equal("BAD", MainProgram.PackInput(5).StatusOfPack)
+        Assert.Equal(2491683, MainProgram.PackInput(5).KB)
+        Assert.Equal("BAD", MainProgram.PackInput(7).StatusOfPack)
     End Sub
 
     <Fact>

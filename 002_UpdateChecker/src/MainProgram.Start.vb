@@ -39,6 +39,9 @@ Partial Module MainProgram
         Get_IE10_Updates()
         Get_IE11_Updates()
 
+        ' A package of the listing is OK until a rule marks it otherwise.
+        Pack0.StatusOfPack = "OK"
+        Pack0.StatusInfoOfPack = ""
         Dim Language As String = ""
         Dim line11words(4) As String
         Dim ErrorText As String = ""
@@ -64,6 +67,35 @@ Partial Module MainProgram
 
         getop1.ShowDialog()
         If Not JaClicked Then Return
+
+        getop2.ShowDialog()
+        If Not JaClicked Then Return
+        Get_SatisfyWU_Updates()
+        Get_LDR_Updates_to_keep()
+        Set_SatisfyWU_update_flag(New Package() {}, 0)
+        Cal_counters(PackInput, DataLines)
+    End Sub
+
+    ''' <summary>
+    ''' Runs Check_XX_State for each add-on that Check Options offers, with the state of its box.
+    ''' </summary>
+    Public Sub Check_Addons()
+        Dim Addons As New Dictionary(Of String, CheckBox) From {
+            {"IE8", getop1.Check_for_IE8}, {"IE9", getop1.Check_for_IE9}, {"IE10", getop1.Check_for_IE10}, {"IE11", getop1.Check_for_IE11},
+            {"RSAT", getop1.Check_for_RSAT}, {"ADLDS", getop1.Check_for_ADLDS}, {"VPC", getop1.Check_for_VPC}, {"WIF", getop1.Check_for_WIF},
+            {"WUC", getop1.Check_for_WUC}, {"ADFS 2.0", getop1.Check_for_ADFS}, {"MediaServer", getop1.Check_for_MediaServer},
+            {"iSCSI TargetDisk", getop1.Check_for_iSCSI_TargetDisk}, {ServerBPA, getop1.Check_for_ServerBPA},
+            {SystemReadiness, getop1.Check_for_SystemReadiness}, {WinHelp, getop1.Check_for_WinHelp}, {Fmapi, getop1.Check_for_Fmapi},
+            {MSAgent, getop1.Check_for_MSAgent}, {NTBackup, getop1.Check_for_NTBackup}, {BrowserChoice, getop1.Check_for_BrowserChoice},
+            {PlatformUpdate, getop1.Check_for_PlatformUpdate}, {DirectAccess20, getop1.Check_for_DirectAccess20},
+            {RDP80, getop1.Check_for_RDP80}, {RDP81, getop1.Check_for_RDP81}, {WindowsActivation, getop1.Check_for_WindowsActivation},
+            {WinMan30, getop1.Check_for_WinMan30}, {WinMan40, getop1.Check_for_WinMan40}, {WinMan50, getop1.Check_for_WinMan50},
+            {WinMan51, getop1.Check_for_WinMan51}, {GetWindowsX, getop1.Check_for_GetWindowsX}, {Telemetry, getop1.Check_for_Telemetry},
+            {EssConnector, getop1.Check_for_EssConnector}, {WorkFolder, getop1.Check_for_WorkFolder},
+            {LockdownManager, getop1.Check_for_LockdownManager}, {SP2, getop1.Check_for_SP2}}
+        For Each Addon In Addons
+            Check_XX_State(Addon.Key, Addon.Value.Checked, PackInput, DataLines, getop2, getop1)
+        Next
     End Sub
 
     ''' <summary>
