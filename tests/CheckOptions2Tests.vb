@@ -6,6 +6,10 @@ Imports UpdateChecker
 ''' </summary>
 Public Class CheckOptions2Tests
 
+    Public Sub New()
+        UI.Ready()
+    End Sub
+
     ''' <summary>
     ''' Runs the program up to Check Options 2 with the SystemReadiness box as given; returns the
     ''' removed count and the SystemReadiness counter in the totals, then in the details.
@@ -14,7 +18,7 @@ Public Class CheckOptions2Tests
         Dim Shown As New List(Of String)
         MainProgram.FoundationTypeInp = 0
         UI.Run(Sub() MainProgram.Main({UI.Listing("client_x64.txt")}),
-               Sub(Window)
+               Function(Window)
                    If TypeOf Window Is ProgramStart Then
                        DirectCast(Window, ProgramStart).YES_Button.PerformClick()
                    ElseIf TypeOf Window Is Get_Check_Options1 Then
@@ -24,17 +28,15 @@ Public Class CheckOptions2Tests
                    Else
                        Dim Options2 = DirectCast(Window, Get_Check_Options2)
                        ' The checks run once the window is shown; the last one is SP2's.
-                       Dim Until As Date = Now.AddSeconds(20)
-                       While Options2.Action_Text.Text <> "Checking " & MainProgram.SP2 & " updates" And Now < Until
-                           Application.DoEvents()
-                       End While
+                       If Options2.Action_Text.Text <> "Checking " & MainProgram.SP2 & " updates" Then Return False
                        Shown.Add(Options2.Removed_NUM.Text & " " & MainProgram.getop1.SystemReadiness_TEXT.Text)
                        Options2.ShowTotal.PerformClick()
                        Shown.Add(Options2.ShowTotal.Text & " " & MainProgram.getop1.SystemReadiness_TEXT.Text)
                        Options2.ShowTotal.PerformClick()
                        Options2.Cancel_Button.PerformClick()
                    End If
-               End Sub)
+                   Return True
+               End Function)
         Return Shown
     End Function
 
@@ -115,6 +117,7 @@ Public Class CheckOptions2Tests
     Public Sub SatisfyWUMarkKeepsOnlyTheNewestInternetExplorer()
         Dim Saved = MainProgram.PackInput
         Dim SavedLines = MainProgram.DataLines
+        Dim SavedList = MainProgram.SatisfyWU_Updates
         Try
             MainProgram.PackInput = New Package(3) {}
             MainProgram.PackInput(1) = Pack(3124275, "OK") : MainProgram.PackInput(1).Is_IE10_update = True
@@ -135,6 +138,7 @@ Public Class CheckOptions2Tests
             MainProgram.IE10_is_installed = False
             MainProgram.PackInput = Saved
             MainProgram.DataLines = SavedLines
+            MainProgram.SatisfyWU_Updates = SavedList
         End Try
     End Sub
 

@@ -6,6 +6,10 @@ Imports UpdateChecker
 ''' </summary>
 Public Class ListingRulesTests
 
+    Public Sub New()
+        UI.Ready()
+    End Sub
+
     Private Shared Function Read(ByVal Text As String) As String
         Dim File As String = IO.Path.GetTempFileName()
         IO.File.WriteAllText(File, Text.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf))

@@ -6,6 +6,10 @@ Imports UpdateChecker
 ''' </summary>
 Public Class StartTests
 
+    Public Sub New()
+        UI.Ready()
+    End Sub
+
     ''' <summary>
     ''' Starts the program with a listing, says Yes to the advice and hands Check Options to Look
     ''' before it is cancelled.
@@ -15,7 +19,7 @@ Public Class StartTests
         ' As at a fresh start; the listing sets it.
         MainProgram.FoundationTypeInp = 0
         UI.Run(Sub() MainProgram.Main({UI.Listing(Name)}),
-               Sub(Window)
+               Function(Window)
                    Shown.Add(Window.Name)
                    If TypeOf Window Is ProgramStart Then
                        DirectCast(Window, ProgramStart).YES_Button.PerformClick()
@@ -27,7 +31,8 @@ Public Class StartTests
                        Shown.Add(DirectCast(Window, DisplayError).Label1.Text)
                        Window.Close()
                    End If
-               End Sub)
+                   Return True
+               End Function)
         Return Shown
     End Function
 
@@ -35,10 +40,11 @@ Public Class StartTests
     Public Sub AdviceNoEndsTheProgram()
         Dim Shown As New List(Of String)
         UI.Run(Sub() MainProgram.Main({UI.Listing("client_x64.txt")}),
-               Sub(Window)
+               Function(Window)
                    Shown.Add(Window.Name)
                    DirectCast(Window, ProgramStart).NO_Button.PerformClick()
-               End Sub)
+                   Return True
+               End Function)
         Assert.Equal({"ProgramStart"}, Shown)
     End Sub
 

@@ -74,6 +74,60 @@ Partial Module MainProgram
         Get_LDR_Updates_to_keep()
         Set_SatisfyWU_update_flag(New Package() {}, 0)
         Cal_counters(PackInput, DataLines)
+
+        ' The output step: the install scripts and the packages to (re)install, in the working folder.
+        If getout.Working_Folder.Text = "" Then getout.Working_Folder.Text = IO.Directory.GetCurrentDirectory()
+        getout.ShowDialog()
+        If Not JaClicked Then Return
+        ReDim super_ADD(DataLines + 1)
+        Updates_to_Add = 0
+        For i = 1 To DataLines
+            Select Case PackInput(i).StatusOfPack
+                Case "ADD", "ADD/GDR", "REMOVE/ADD", "BAD"
+                    Updates_to_Add += 1
+                    super_ADD(Updates_to_Add) = i
+            End Select
+        Next
+        Create_Updater_cmd("Normal", "")
+        If super_ADD.Any(Function(i) i > 0 AndAlso PackInput(i).Is_manual) Then Create_Updater_cmd("Manual", "")
+        If super_ADD.Any(Function(i) i > 0 AndAlso PackInput(i).LDR_Pack) Then Create_Updater_cmd("LDR", "")
+        build_download_links()
+        Download_Packages()
+    End Sub
+
+    ''' <summary>
+    ''' Downloads each package that got a link into the folder of its script, at most
+    ''' MaxNumberofThreads at once, each in its Download_File window, and waits until the windows
+    ''' are closed.
+    ''' </summary>
+    Public Sub Download_Packages()
+        Dim Downloader As New DownloadMultipleLinksThreader(getout)
+        Dim Slots(MaxNumberofThreads) As Threading.Thread
+        show_download_details = "TRUE"
+        For j = 1 To Updates_to_Add
+            Dim Pack As Package = PackInput(super_ADD(j))
+            If Pack.Down_load_path1 = "" Then Continue For
+            Dim Link As URL_Filepath
+            Link.URL1 = Pack.Down_load_path1.Trim(ControlChars.Quote)
+            Link.URL2 = If(Pack.Down_load_path2, "").Trim(ControlChars.Quote)
+            Link.URL3 = If(Pack.Down_load_path3, "").Trim(ControlChars.Quote)
+            Link.FilePath = getout.Working_Folder.Text & "\" & If(Pack.Is_manual, "Manual", If(Pack.LDR_Pack, "LDR", "Normal"))
+            Link.FileName = Pack.filename
+            Link.Name_to_show = Pack.filename
+            Link.InfoText = "KB" & Math.Abs(Pack.KB)
+            Link.thread_number = -1
+            Do
+                Application.DoEvents()
+                Link.thread_number = Array.FindIndex(Slots, 1, Function(Running) Running Is Nothing OrElse Not Running.IsAlive)
+                If Link.thread_number = -1 Then Threading.Thread.Sleep(50)
+            Loop While Link.thread_number = -1
+            Slots(Link.thread_number) = New Threading.Thread(AddressOf Downloader.start_download)
+            Slots(Link.thread_number).Start(Link)
+        Next
+        Do While Slots.Any(Function(Running) Running IsNot Nothing AndAlso Running.IsAlive) Or Application.OpenForms.OfType(Of Download_File)().Any()
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
     End Sub
 
     ''' <summary>

@@ -31,6 +31,7 @@ Public Class DownloadMultipleLinksThreader
                           Window.Thread_number = Link_to_use.thread_number
                           Window.Show()
                           Window.Timer1.Start()
+                          AddHandler Window.FormClosed, Sub() Window.Timer1.Stop()
                           Window.cmdDownload_Direct()
                       End Sub)
             Do
