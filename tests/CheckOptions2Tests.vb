@@ -11,10 +11,10 @@ Public Class CheckOptions2Tests
     End Sub
 
     ''' <summary>
-    ''' Runs the program up to Check Options 2 with the SystemReadiness box as given; returns the
-    ''' removed count and the SystemReadiness counter in the totals, then in the details.
+    ''' Runs the program up to Check Options 2 with the RDP80 box as given; returns the
+    ''' removed count and the RDP80 counter in the totals, then in the details.
     ''' </summary>
-    Private Shared Function Counters(ByVal SystemReadiness As Boolean) As List(Of String)
+    Private Shared Function Counters(ByVal RDP80 As Boolean) As List(Of String)
         Dim Shown As New List(Of String)
         MainProgram.FoundationTypeInp = 0
         UI.Run(Sub() MainProgram.Main({UI.Listing("client_x64.txt")}),
@@ -23,15 +23,15 @@ Public Class CheckOptions2Tests
                        DirectCast(Window, ProgramStart).YES_Button.PerformClick()
                    ElseIf TypeOf Window Is Get_Check_Options1 Then
                        Dim Options = DirectCast(Window, Get_Check_Options1)
-                       Options.Check_for_SystemReadiness.Checked = SystemReadiness
+                       Options.Check_for_RDP80.Checked = RDP80
                        Options.OK_Button.PerformClick()
                    Else
                        Dim Options2 = DirectCast(Window, Get_Check_Options2)
                        ' The checks run once the window is shown; the last one is SP2's.
                        If Options2.Action_Text.Text <> "Checking " & MainProgram.SP2 & " updates" Then Return False
-                       Shown.Add(Options2.Removed_NUM.Text & " " & MainProgram.getop1.SystemReadiness_TEXT.Text)
+                       Shown.Add(Options2.Removed_NUM.Text & " " & MainProgram.getop1.RDP80_TEXT.Text)
                        Options2.ShowTotal.PerformClick()
-                       Shown.Add(Options2.ShowTotal.Text & " " & MainProgram.getop1.SystemReadiness_TEXT.Text)
+                       Shown.Add(Options2.ShowTotal.Text & " " & MainProgram.getop1.RDP80_TEXT.Text)
                        Options2.ShowTotal.PerformClick()
                        Options2.Cancel_Button.PerformClick()
                    End If

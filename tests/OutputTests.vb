@@ -16,6 +16,12 @@ Public Class OutputTests
     Private Shared ReadOnly Port As Integer = Serve()
 
     ''' <summary>
+    ''' Makes sure the stand-in web server runs, for the other test classes that need it.
+    ''' </summary>
+    Public Shared Sub Serve_once()
+    End Sub
+
+    ''' <summary>
     ''' Starts the stand-in web server on tests/data/www and sends the program's requests to it.
     ''' </summary>
     Private Shared Function Serve() As Integer

@@ -15,6 +15,7 @@ Partial Module MainProgram
             "Installing or removing updates changes the system: make a backup before you run the scripts."
         Advice.ShowDialog()
         If Not JaClicked Then Return
+        If Not Do_not_check_for_new_version Then New_version_avalible()
 
         Dim FileIn As String
         If args.Length > 0 Then
