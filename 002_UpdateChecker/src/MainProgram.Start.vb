@@ -3,8 +3,9 @@ Imports System.Security.Principal
 Partial Module MainProgram
 
     ''' <summary>
-    ''' The program's start: the security advice, then the package listing (the first argument,
-    ''' else an open-file dialog), then Check Options.
+    ''' The program's start: the security advice and the version check, then the package listing
+    ''' (the first argument, else an open-file dialog), Check Options, Check Options 2 and the
+    ''' output step.
     ''' </summary>
     Public Sub Main(ByVal args() As String)
         Application.EnableVisualStyles()
