@@ -99,6 +99,8 @@ Public Class OutputTests
                    Dim Download = DirectCast(Window, Download_File)
                    If Not Running And Download.Cancel_Button.Text <> "Close" Then Return False
                    Look(Download)
+                   ' A restarted download is handed to Look again once it has ended.
+                   If Download.Cancel_Button.Text <> "Close" Then Return False
                    Window.Close()
                    Return True
                End Function)
@@ -106,10 +108,28 @@ Public Class OutputTests
 
     <Fact>
     Public Sub MissingFilesFailAndCanBeRestarted()
-        Dim Missing As String = "", NoLink As String = ""
-        Download("http://download.windowsupdate.com/missing.msu", Sub(Window) Missing = Ended(Window))
+        Dim Missing As String = "", Restarted As String = "", NoLink As String = ""
+        Dim Served As String = IO.Path.Combine(UI.Listing("www"), "download.windowsupdate.com", "missing.msu")
+        Try
+            Download("http://download.windowsupdate.com/missing.msu",
+                     Sub(Window)
+                         If Missing = "" Then
+                             Missing = Ended(Window)
+                             IO.File.WriteAllText(Served, "served late")
+                             Window.cmdDownload.PerformClick()
+                         Else
+                             ' Close is pressed while the window's own timer ticks.
+                             Restarted = Ended(Window)
+                             Window.BeginInvoke(New Action(AddressOf Window.Cancel_Button.PerformClick))
+                             Window.Timer1.GetType().GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Window.Timer1, {EventArgs.Empty})
+                         End If
+                     End Sub)
+        Finally
+            IO.File.Delete(Served)
+        End Try
         Download(MainProgram.no_download_link, Sub(Window) NoLink = Ended(Window))
         Assert.Equal("failed|Restart|True|True|Download error: " & vbCrLf & "The remote server returned an error: (404) Not Found." & vbCrLf & "Try again", Missing)
+        Assert.Equal("complete|Restart|False|True|", Restarted)
         Assert.Equal("failed|Restart|False|True|Download error: " & vbCrLf & "no download link" & vbCrLf, NoLink)
     End Sub
 

@@ -182,6 +182,8 @@ Public Class Download_File
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Application.DoEvents()
+        ' A click on Close, handled just now, has closed and disposed this window.
+        If IsDisposed Then Exit Sub
         ' A global abort closes this dialog.
         If Equals(cancel_all_downloads, 1) Then
             cmdDownload.Enabled = False
