@@ -134,6 +134,23 @@ Public Class OutputTests
     End Sub
 
     <Fact>
+    Public Sub DownloadShowsItsProgress()
+        Dim Served As String = IO.Path.Combine(UI.Listing("www"), "download.windowsupdate.com", "large.msu")
+        IO.File.WriteAllBytes(Served, New Byte(199999) {})
+        Dim Progress As String = "", Speed As String = ""
+        Try
+            Download("http://download.windowsupdate.com/large.msu", Sub(Window)
+                                                                        Progress = Window.lblProgress.Text
+                                                                        Speed = Window.Ratexxx.Text
+                                                                    End Sub)
+        Finally
+            IO.File.Delete(Served)
+        End Try
+        Assert.Equal(MainProgram.FormatFileSize(200000, False) & " of " & MainProgram.FormatFileSize(200000, False), Progress)
+        Assert.NotEqual("N/A", Speed)
+    End Sub
+
+    <Fact>
     Public Sub CancelStopsARunningDownload()
         ' A server that sends its file slowly, so that the download is still running.
         Dim Slow As New TcpListener(IPAddress.Loopback, 0)

@@ -107,6 +107,18 @@ Public Class Download_File
         DownloadStartTime = Now
     End Sub
 
+    Private Sub _Downloader_AmountDownloadedChanged(ByVal iNewProgress As Long) Handles _Downloader.AmountDownloadedChanged
+        Dim Rate As Long = CLng(iNewProgress / Math.Max(0.001, (Now - DownloadStartTime).TotalSeconds))
+        lblProgress.Text = FormatFileSize(iNewProgress, False) & If(FileSize > 0, " of " & FormatFileSize(FileSize, False), "")
+        Ratexxx.Text = FormatFileSize(Rate, False) & "/s"
+        Download_Rates_of_Threads(Thread_number) = Rate
+        If FileSize > 0 And Rate > 0 Then
+            ProgBar.Value = CInt(iNewProgress * 1000 \ FileSize)
+            Download_Ticks_Remaining(Thread_number) = TimeSpan.FromSeconds((FileSize - iNewProgress) / Rate)
+            Diftime.Text = Download_Ticks_Remaining(Thread_number).ToString("hh\:mm\:ss")
+        End If
+    End Sub
+
     Private Sub _Downloader_FileDownloadCompletes() Handles _Downloader.FileDownloadCompletes
         Dim time_remaining As TimeSpan = New TimeSpan(0)
 
