@@ -31,7 +31,11 @@ Public Class DownloadMultipleLinksThreader
                           Window.Thread_number = Link_to_use.thread_number
                           Window.Show()
                           Window.Timer1.Start()
-                          AddHandler Window.FormClosed, Sub() Window.Timer1.Stop()
+                          AddHandler Window.FormClosed, Sub()
+                                                            Window.Timer1.Stop()
+                                                            ' Closed by its search link: the search for the file opens.
+                                                            If Window.Diftime.Text = "search" Then Process.Start(BritenixSearchUrl & Link_to_use.FileName)
+                                                        End Sub
                           Window.cmdDownload_Direct()
                       End Sub)
             Do

@@ -37,7 +37,9 @@ Module WebServer
                 If Line.StartsWith("Host:", StringComparison.OrdinalIgnoreCase) Then Host = Line.Substring(5).Trim()
                 Line = Reader.ReadLine()
             Loop
-            Dim Target As New Uri(If(Request(1).StartsWith("http://"), Request(1), "http://" & Host & Request(1)))
+            ' A tunnel for an https address (CONNECT host:443) is not served: it gets the 404.
+            Dim Target As New Uri(If(Request(0) = "CONNECT", "http://" & Request(1),
+                                     If(Request(1).StartsWith("http://"), Request(1), "http://" & Host & Request(1))))
             Dim File As String = IO.Path.Combine(Folder, Target.Host, Uri.UnescapeDataString(Target.AbsolutePath).TrimStart("/"c))
             Dim Body() As Byte = If(IO.File.Exists(File), IO.File.ReadAllBytes(File), Text.Encoding.ASCII.GetBytes("not found"))
             Dim Status As String = If(IO.File.Exists(File), "200 OK", "404 Not Found")
