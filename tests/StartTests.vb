@@ -89,13 +89,14 @@ Public Class StartTests
     Public Sub DoNotIgnoreAnyLocksAndRestores()
         Dim States As New List(Of String)
         Start("client_x64.txt", Sub(Options)
-                                    States.Add(Options.Check_for_RSAT.Checked & " " & Options.Check_for_RSAT.Enabled)
+                                    Dim State = Function() Options.Check_for_RSAT.Checked & " " & Options.Check_for_RSAT.Enabled & " " & Options.Check_for_WUC.Checked & " " & Options.Check_for_WUC.Enabled
+                                    States.Add(State())
                                     Options.Do_not_ignore_any.Checked = True
-                                    States.Add(Options.Check_for_RSAT.Checked & " " & Options.Check_for_RSAT.Enabled)
+                                    States.Add(State())
                                     Options.Do_not_ignore_any.Checked = False
-                                    States.Add(Options.Check_for_RSAT.Checked & " " & Options.Check_for_RSAT.Enabled)
+                                    States.Add(State())
                                 End Sub)
-        Assert.Equal({"False True", "True False", "False True"}, States)
+        Assert.Equal({"False True False True", "True False True False", "False True False True"}, States)
     End Sub
 
 End Class

@@ -94,7 +94,7 @@ Partial Public Class Get_Check_Options1
             End If
             If WUC_change_possible = True Then
                 Check_for_WUC.Enabled = False
-                Check_for_WUC.Checked = False
+                Check_for_WUC.Checked = True
             End If
             If Other_Addition_change_possible = True Then
                 Check_for_Other_Addition.Enabled = False
