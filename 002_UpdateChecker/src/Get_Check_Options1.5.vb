@@ -45,7 +45,7 @@ Partial Public Class Get_Check_Options1
         If (MainProgram.IE10_is_installed Or MainProgram.IE11_is_installed) Then
             ToolTip1.SetToolTip(Check_for_IE9, "IE10/IE11 found!" + vbCrLf + "If this box is unchecked, IE9 updates will be treated as removable!" + vbCrLf + "If you check this box, BRITENIX will search for missing IE9 updates!")
             Check_for_IE9.Checked = False
-            Check_for_IE9.Enabled = True
+            Check_for_IE9.Enabled = Not (MainProgram.Foundation_is_W7Ex64I Or MainProgram.Foundation_is_W7Ex86I)
             If MainProgram.IE9_is_installed Then
                 IE9_TEXT.Text = "IE9 packs found"
             Else
@@ -714,11 +714,9 @@ Partial Public Class Get_Check_Options1
             Timer3.Interval = 1000
             Timer3.Start()
             RDP81_TEXT.Visible = True
-            Num_of_Bad_Found.Visible = True
         Else
             Timer3.Stop()
             RDP81_TEXT.Visible = False
-            Num_of_Bad_Found.Visible = False
         End If
     End Sub
 
