@@ -425,8 +425,8 @@ Partial Module MainProgram
             i += 1
             getop1.WinMan51_TEXT.Text = CStr(Counters_in(i) + Counters_ADD(i) - Counters_remove(i))
             i += 1
-            ' SP2 shows at most 1, e.g. a net count of 3 is shown as 1.
-            getop1.SP2_TEXT.Text = CStr(Math.Min(1, Counters_in(i) + Counters_ADD(i) - Counters_remove(i)))
+            ' SP2 shows its net count, e.g. a net count of 3 is shown as 3.
+            getop1.SP2_TEXT.Text = CStr(Counters_in(i) + Counters_ADD(i) - Counters_remove(i))
             i += 1
             getop1.Telemetry_TEXT.Text = CStr(Counters_in(i) + Counters_ADD(i) - Counters_remove(i))
             i += 1
