@@ -35,7 +35,7 @@ Public Class VersionCheckTests
                            Shown.Add(DirectCast(Window, DisplayError).Testlauf.Text)
                            Window.Close()
                        Else
-                           Window.Controls.OfType(Of Button)().First(Function(Answer) Answer.Text.Replace("&", "") = "No").PerformClick()
+                           Window.Controls.OfType(Of Button)().First(Function(Answer) {"No", "OK"}.Contains(Answer.Text.Replace("&", ""))).PerformClick()
                        End If
                        Return True
                    End Function)
@@ -56,6 +56,14 @@ Public Class VersionCheckTests
         Assert.Equal("version is pre-release", Check("0.9.1.0").Last().Split("|"c)(2))
         Dim Newer = Check("1.2.0.0")
         Assert.Equal({"Security Advice", "New BRITENIX for Win7 version", "Check Options", "new version available|new version available|new version available"}, Newer)
+        ' A newer version already downloaded into the current folder is not offered again.
+        Dim Downloaded As String = IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "BRITENIX W7 v.1.2.0.0.zip")
+        IO.File.WriteAllText(Downloaded, "")
+        Try
+            Assert.Equal({"Security Advice", "UpdateChecker", "Check Options", "new version available|new version available|new version available"}, Check("1.2.0.0"))
+        Finally
+            IO.File.Delete(Downloaded)
+        End Try
         Assert.Equal({"Security Advice", "Info Message", "INFO", "Check Options", "version is up-to-date|version is up-to-date|version is up-to-date"}, Check("1.0.0.0 m"))
     End Sub
 

@@ -86,7 +86,7 @@ Partial Module MainProgram
 
                         line = line.Replace(" m", "")
                         response.Close()
-                        If Not IO.File.Exists(IO.Directory.GetCurrentDirectory & "\BRITENIX UpdateChecker-Beta-v." & line & ".zip") Then
+                        If Not IO.File.Exists(IO.Directory.GetCurrentDirectory & "\BRITENIX W7 v." & line & ".zip") Then
                             Dim answer As MsgBoxResult
                             answer = MsgBox("New BRITENIX for Win7 version " & line & " available! " & vbCrLf & "Download this version ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "New BRITENIX for Win7 version")
                             If answer = vbYes Then
@@ -443,7 +443,7 @@ Next_package:
             Dim response As System.Net.HttpWebResponse = CType(request.GetResponse(), System.Net.HttpWebResponse)
 
             Dim FileSize As Long = response.ContentLength
-            Dim BufferSize As Integer = CInt(Math.Min(4096, FileSize))
+            Dim BufferSize As Integer = CInt(Math.Min(4096, If(FileSize < 0, 4096, FileSize)))
             Dim Buffer(BufferSize) As [Byte]
 
             fixObj = New System.Text.UTF8Encoding
