@@ -38,8 +38,8 @@ Partial Module MainProgram
                 End If
             End If
 
-            ' A negative KB matches the search by its absolute value.
-            If Math.Abs(Pack(i).KB) = KBsearch And (Pack(i).ReleaseType = ReleaseTypeSearch Or ReleaseTypeSearch = "nocheck") And (Pack(i).VersionText = VersionSearch Or VersionSearch = "nocheck") Then
+            ' A negative KB matches the search by its absolute value, or by its own value.
+            If (Math.Abs(Pack(i).KB) = KBsearch Or Pack(i).KB = KBsearch) And (Pack(i).ReleaseType = ReleaseTypeSearch Or ReleaseTypeSearch = "nocheck") And (Pack(i).VersionText = VersionSearch Or VersionSearch = "nocheck") Then
 
                 If NameSearch = "nocheck" Then
                     If retVal = 0 Then
