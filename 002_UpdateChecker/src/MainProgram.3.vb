@@ -79,7 +79,7 @@ Partial Module MainProgram
                 ' Opened in binary mode only to look at the first line, and closed again before
                 ' the text reader opens the same file. File number 1 must not already be open
                 ' elsewhere, or FileOpen fails.
-                FileOpen(1, FileIn, OpenMode.Binary, OpenAccess.ReadWrite, OpenShare.LockWrite)
+                FileOpen(1, FileIn, OpenMode.Binary, OpenAccess.Read, OpenShare.LockWrite)
                 z = 0
                 If EOF(1) = False Then
 
@@ -116,7 +116,7 @@ Partial Module MainProgram
                 ' The loop keeps going only when element 1 equals "Error: 740" exactly. Elements 1
                 ' to 6 are then appended to ErrorText, and z > 1 at the label ends the sub. Any
                 ' other element 1 jumps straight to the label with z = 0.
-                While z < ainput.Length And z < 6
+                While z < ainput.Length - 1 And z < 6
                     line = ainput(z + 1)
 
                     If (line <> "Error: 740" And z = 0) Then GoTo test
@@ -132,7 +132,7 @@ test:
                 z = 0
                 ' Looks for an error line among elements 1 to 9. Column 2 is checked too, because
                 ' an element may still begin with the line feed left by the split.
-                While z < ainput.Length And z < 9
+                While z < ainput.Length - 1 And z < 9
                     line = ainput(z + 1)                                                      'Maximal 8 lines until English Code Page
                     If Mid(line, 1, 7) = "Error: " Or Mid(line, 2, 7) = "Error: " Then
                         spaces = True
@@ -161,7 +161,7 @@ test:
 
             For z = 1 To 12
                 ' Running out of elements reports the header line number where the file stopped.
-                end_loop = i > ainput.Length
+                end_loop = i >= ainput.Length
                 If Not end_loop Then
 
                     line = ainput(i)
@@ -169,7 +169,7 @@ test:
                     ' At this point i already equals z, so ainput(z) is the element the next pass
                     ' will read. Each line is cleaned one step ahead, and ainput(0) never has a
                     ' line feed to strip.
-                    If Left(ainput(z), 1) = vbLf Then
+                    If z < ainput.Length AndAlso Left(ainput(z), 1) = vbLf Then
                         ainput(z) = Mid(ainput(z), 2)
                     End If
                     ' Preset for each header line, so any mismatch exit below names the line
