@@ -501,7 +501,7 @@ Partial Module MainProgram
         ADD_UPDATE(NumberOfSSU_updates, SSU_Updates, 5010451) 'outubro 11, 2022
         ADD_UPDATE(NumberOfSSU_updates, SSU_Updates, 5011649) 'Janeiro 10, 2023
 
-        Array.Sort(ESU_Updates, 1, NumberOfESU_updates)
+        Array.Sort(SSU_Updates, 1, NumberOfSSU_updates)
     End Sub
 
 End Module
