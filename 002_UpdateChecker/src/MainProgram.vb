@@ -438,6 +438,7 @@ Partial Friend Module MainProgram 'BRITENIX_Prog_730 ESU for all E-OS
         Dim EndPos As Integer
         Dim OrgPos As Integer
         Dim array_index As Long
+        Dim number_not_found As Integer = 0
         ' The original text is kept because New_updates is consumed while parsing, and the -1 case
         ' compares against it.
         start_new_updates = New_updates
@@ -467,6 +468,7 @@ Partial Friend Module MainProgram 'BRITENIX_Prog_730 ESU for all E-OS
                 If Pack(array_index).KB = new_updates_array(OrgPos) And Pack(array_index).Is_added_from_Ref = False Then found = True : Exit For
             Next
             If Not found Then
+                number_not_found = number_not_found + 1
                 If Not_updated = "" Then
                     Not_updated = new_updates_array(OrgPos)
                 Else
@@ -474,16 +476,19 @@ Partial Friend Module MainProgram 'BRITENIX_Prog_730 ESU for all E-OS
                 End If
             End If
         Next
-        ' -1 needs Not_updated to equal the input text exactly, which happens only when the input
-        ' uses ", " between numbers. For example, "5014012, 5013999" with neither present gives
-        ' -1, but "5014012,5013999" with neither present gives 0.
+        ' -1 is returned when none of the listed KBs is found, whether the input uses ", " or ","
+        ' between numbers. For example, "5014012,5013999" with neither present gives -1.
         Select Case Not_updated
             Case ""
                 test_if_all_newest_updates_are_installed = 1
             Case start_new_updates
                 test_if_all_newest_updates_are_installed = -1
             Case Else
-                test_if_all_newest_updates_are_installed = 0
+                If number_not_found = number_of_new_updates Then
+                    test_if_all_newest_updates_are_installed = -1
+                Else
+                    test_if_all_newest_updates_are_installed = 0
+                End If
         End Select
     End Function
     ''' <summary>
@@ -536,8 +541,8 @@ RepeatOperation:
             ' character above 127 as '?', including any such character in the working folder path.
             Path_file_with_path = My.Computer.FileSystem.OpenTextFileWriter(getout.Outputfilename.Text, False, asciiEncoding)
         Catch ex As Exception
-            ' Same rule as in delete_file: Retry reopens the file, and Cancel ends the whole
-            ' program through End.
+            ' Same rule as in delete_file for error 57: Retry reopens the file, and Cancel ends the
+            ' whole program through End. Any other exception is passed on to the caller.
             If Err.Number = 57 Then
                 response = MsgBox(Err.Description & vbCrLf & vbCrLf, MsgBoxStyle.Question + MsgBoxStyle.RetryCancel)
                 If response = vbRetry Then ' User chose Retry.
@@ -545,6 +550,8 @@ RepeatOperation:
                 Else
                     End
                 End If
+            Else
+                Throw
             End If
         End Try
         For response = 0 To 5
