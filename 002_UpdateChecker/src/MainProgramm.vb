@@ -336,10 +336,12 @@ Partial Module MainProgram
             End If
         Next j
         ' The first Replace renames every occurrence that is followed by a separator. Only a final
-        ' occurrence can remain after it, and the EndsWith branch handles that one.
+        ' occurrence can remain after it, and the EndsWith branch or the sole-entry check handles that one.
         Missing_Updates = Missing_Updates.Replace("3125574, ", "SP2, ")
         If Missing_Updates.EndsWith(", 3125574") Then
             Missing_Updates = Missing_Updates.Replace(", 3125574", ", SP2")
+        ElseIf Missing_Updates = "3125574" Then
+            Missing_Updates = "SP2"
         End If
         ' String.Replace works left to right without overlapping matches, so one pass only halves
         ' a run. For example, "SP2, SP2, SP2" becomes "SP2, SP2" after one pass and "SP2" after
@@ -410,6 +412,8 @@ Partial Module MainProgram
         Missing_Updates = Missing_Updates.Replace("3125574, ", "SP2, ")
         If Missing_Updates.EndsWith(", 3125574") Then
             Missing_Updates = Missing_Updates.Replace(", 3125574", ", SP2")
+        ElseIf Missing_Updates = "3125574" Then
+            Missing_Updates = "SP2"
         End If
         For j = 1 To SBS2011
             Missing_Updates = Missing_Updates.Replace("SP2, SP2", "SP2")
