@@ -13,17 +13,17 @@ Partial Module MainProgram
 
         Dim Splitted() As String = Reference_file.Split(CChar(vbCr))
 
-        Dim writerrr As New StreamWriter(compressionStream)
+        Dim writer As New StreamWriter(compressionStream)
         For i = 0 To Splitted.Length - 1
-            writerrr.Write(Splitted(i))
+            writer.Write(Splitted(i))
         Next
-        writerrr.Close()
+        writer.Close()
     End Sub
 
     Public Function Test_if_user_has_admin_rights(ByRef WinSP1_installed As Boolean, ByRef Win2008R2_running As Boolean, ByRef Win8_installed As Boolean) As Integer
         Dim back As Integer = -1
-        Dim readita As String
-        readita = Environment.GetEnvironmentVariable("windir") & "\system32\dism.exe"
+        Dim dism_path As String
+        dism_path = Environment.GetEnvironmentVariable("windir") & "\system32\dism.exe"
 
         Dim WVI As New OSVersionInfoEX
 
@@ -63,7 +63,7 @@ Partial Module MainProgram
                 Dim streamRead As New System.IO.StreamReader(streamResponse)
                 Dim readBuff(256) As [Char]
                 Dim count As Integer = streamRead.Read(readBuff, 0, 256)
-                line = System.Convert.ToString(New [String](readBuff)).Substring(0, count)
+                line = New [String](readBuff).Substring(0, count)
                 streamRead.Close()
                 streamResponse.Close()
                 response.Close()
