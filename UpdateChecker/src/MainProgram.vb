@@ -434,14 +434,10 @@ Partial Friend Module MainProgram 'BRITENIX_Prog_730 ESU for all E-OS
         ' Index 0 stays unused, so New_updates may hold at most 30 KB numbers; a 31st raises
         ' IndexOutOfRangeException.
         Dim new_updates_array(30) As Long
-        Dim start_new_updates As String
         Dim EndPos As Integer
         Dim OrgPos As Integer
         Dim array_index As Long
         Dim number_not_found As Integer = 0
-        ' The original text is kept because New_updates is consumed while parsing, and the -1 case
-        ' compares against it.
-        start_new_updates = New_updates
         test_if_all_newest_updates_are_installed = -1
         number_of_new_updates = 0
         Not_updated = ""
@@ -478,17 +474,13 @@ Partial Friend Module MainProgram 'BRITENIX_Prog_730 ESU for all E-OS
         Next
         ' -1 is returned when none of the listed KBs is found, whether the input uses ", " or ","
         ' between numbers. For example, "5014012,5013999" with neither present gives -1.
-        Select Case Not_updated
-            Case ""
+        Select Case number_not_found
+            Case 0
                 test_if_all_newest_updates_are_installed = 1
-            Case start_new_updates
+            Case number_of_new_updates
                 test_if_all_newest_updates_are_installed = -1
             Case Else
-                If number_not_found = number_of_new_updates Then
-                    test_if_all_newest_updates_are_installed = -1
-                Else
-                    test_if_all_newest_updates_are_installed = 0
-                End If
+                test_if_all_newest_updates_are_installed = 0
         End Select
     End Function
     ''' <summary>
