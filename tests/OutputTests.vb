@@ -208,4 +208,20 @@ Public Class OutputTests
         Assert.Equal({"False True True", "True False False"}, States)
     End Sub
 
+    ''' <summary>
+    ''' Two releases of one update for the same browser get their own links and file names.
+    ''' </summary>
+    <Fact>
+    Public Sub ReleasesOfOneUpdateGetTheirOwnFileNames()
+        MainProgram.Get_Direct_Links()
+        Dim Found As New List(Of String)
+        For Each Release As String In {"10.2.1.0", "10.2.1.1"}
+            Dim Package As Package
+            Package.KB = 3003057 : Package.Is_IE10_update = True : Package.VersionText = Release
+            Package.Platform = "x64" : Package.filename = "IE10-Windows6.1-KB3003057-x64.msu"
+            Found.Add(MainProgram.Find_in_Direct_Links(Package, False).Contains("/2014/1" & Found.Count & "/") & " " & Package.filename)
+        Next
+        Assert.Equal({"True IE10-Windows6.1-KB3003057-x64.msu", "True IE10-Windows6.1-KB3003057-x64-r2.msu"}, Found)
+    End Sub
+
 End Class

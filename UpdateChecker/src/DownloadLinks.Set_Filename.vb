@@ -247,7 +247,7 @@ Partial Module DownloadLinks
             Case 3003057
                 If Pack.VersionText = "10.2.1.0" Then
                 End If
-                If Pack.VersionText = "10.2.1.0" Then
+                If Pack.VersionText = "10.2.1.1" Then
                     tmp = Set_Revision(Pack.filename, ".msu", "-r2.msu")
                 End If
 
