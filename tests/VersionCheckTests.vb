@@ -13,10 +13,11 @@ Public Class VersionCheckTests
     End Sub
 
     ''' <summary>
-    ''' Starts the program with the given version file, answers No to a download offer and
-    ''' returns the windows shown and the text of the three links.
+    ''' Starts the program with the given version file, gives Offer as the answer to a download
+    ''' offer and returns the windows shown, the address of a download and the text of the three
+    ''' links.
     ''' </summary>
-    Private Shared Function Check(ByVal Version As String) As List(Of String)
+    Private Shared Function Check(ByVal Version As String, Optional ByVal Offer As String = "No") As List(Of String)
         Dim File As String = UI.Listing("www/updates.example/version/BRITENIX_W7.txt")
         Dim Original As String = IO.File.ReadAllText(File)
         Dim Shown As New List(Of String)
@@ -30,12 +31,18 @@ Public Class VersionCheckTests
                        If TypeOf Window Is ProgramStart Then
                            DirectCast(Window, ProgramStart).YES_Button.PerformClick()
                        ElseIf TypeOf Window Is Get_Check_Options1 Then
+                           If Application.OpenForms.OfType(Of Download_File)().Any() Then Return False
                            DirectCast(Window, Get_Check_Options1).CANCEL_Button.PerformClick()
                        ElseIf TypeOf Window Is DisplayError Then
                            Shown.Add(DirectCast(Window, DisplayError).Testlauf.Text)
                            Window.Close()
+                       ElseIf TypeOf Window Is Download_File Then
+                           Dim Download = DirectCast(Window, Download_File)
+                           If Download.Cancel_Button.Text <> "Close" Then Return False
+                           Shown.Add(Download.URL1.Text)
+                           Download.Cancel_Button.PerformClick()
                        Else
-                           Window.Controls.OfType(Of Button)().First(Function(Answer) {"No", "OK"}.Contains(Answer.Text.Replace("&", ""))).PerformClick()
+                           Window.Controls.OfType(Of Button)().First(Function(Answer) {Offer, "OK"}.Contains(Answer.Text.Replace("&", ""))).PerformClick()
                        End If
                        Return True
                    End Function)
@@ -56,6 +63,8 @@ Public Class VersionCheckTests
         Assert.Equal("version is pre-release", Check("0.9.1.0").Last().Split("|"c)(2))
         Dim Newer = Check("1.2.0.0")
         Assert.Equal({"Security Advice", "New BRITENIX for Win7 version", "Check Options", "new version available|new version available|new version available"}, Newer)
+        ' An accepted offer fetches the new version over https.
+        Assert.Contains("https://updates.example/download/BRITENIX W7 UpdateChecker-Beta-v.1.2.0.0.zip", Check("1.2.0.0", "Yes"))
         ' A newer version already downloaded into the current folder is not offered again.
         Dim Downloaded As String = IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "BRITENIX W7 v.1.2.0.0.zip")
         IO.File.WriteAllText(Downloaded, "")

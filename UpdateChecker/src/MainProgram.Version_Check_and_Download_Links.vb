@@ -95,7 +95,7 @@ Partial Module MainProgram
                                 Dim Link_to_use As URL_Filepath
                                 DMLtd.Priority = System.Threading.ThreadPriority.Lowest
 
-                                Link_to_use.URL1 = "http://updates.example/download/BRITENIX W7 UpdateChecker-Beta-v." & line & ".zip"
+                                Link_to_use.URL1 = "https://updates.example/download/BRITENIX W7 UpdateChecker-Beta-v." & line & ".zip"
                                 Link_to_use.URL2 = ""
                                 Link_to_use.URL3 = ""
                                 Link_to_use.FilePath = IO.Directory.GetCurrentDirectory
