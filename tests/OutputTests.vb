@@ -215,6 +215,7 @@ Public Class OutputTests
     Public Sub ReleasesOfOneUpdateGetTheirOwnFileNames()
         MainProgram.Get_Direct_Links()
         Dim Found As New List(Of String)
+        ' The first release's links lie under /2014/10/, the second's under /2014/11/.
         For Each Release As String In {"10.2.1.0", "10.2.1.1"}
             Dim Package As Package
             Package.KB = 3003057 : Package.Is_IE10_update = True : Package.VersionText = Release
